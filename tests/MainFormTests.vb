@@ -14,4 +14,13 @@ Public Class MainFormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ProgramStartMakesTheMainWindowItsMainForm()
+        Dim start = GetType(QuikSearchMainForm).Assembly.EntryPoint.DeclaringType
+        Dim app = Activator.CreateInstance(start)
+        Const Hidden = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        start.GetMethod("OnCreateMainForm", Hidden).Invoke(app, Nothing)
+        Assert.IsType(Of QuikSearchMainForm)(start.GetProperty("MainForm", Hidden).GetValue(app)).Dispose()
+    End Sub
+
 End Class
